@@ -1,0 +1,4 @@
+Partial Class SearchStars_Dialog
+    Inherits System.Windows.Forms.Form
+
+End Class
