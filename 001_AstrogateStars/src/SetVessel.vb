@@ -570,7 +570,7 @@ Public Class SetVessel
         M2 = Val(Stards.Tables("Stars").Rows(0).Item("Mass"))
         con.Close()
         ' Holds seconds since the epoch, not days; TMDead below is also in seconds.
-        Dim DateMJD As Double = DateDiff(DateInterval.Second, #11/17/1858#, Date_In.Text) 'Get Datasin Seconds since Modified Julian OD
+        Dim DateMJD As Double = DateDiff(DateInterval.Second, #11/17/1858#, CDate(Date_In.Text)) 'Get Datasin Seconds since Modified Julian OD
         Dim TMDead As Double = DateDiff(DateInterval.Second, #11/17/1858#, #1/1/2000#)
         ' This local a hides the form's a, so the rest of this function uses the planet's
         ' semi-major axis.
