@@ -22,10 +22,11 @@ Public Class MultiStarMenu
         NewSys.DestCoord = Dest_Coord.Text()
 
         If NewSys.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' CurLoc is updated only on OK, so only confirmed choices are saved.
+            ' CurLoc and DestLoc are updated only on OK, so only confirmed choices are saved.
             Curnt_Coord.Text() = NewSys.CurCoord()
             CurLoc = NewSys.CurCoord()
             Dest_Coord.Text() = NewSys.DestCoord()
+            DestLoc = NewSys.DestCoord()
         End If
 
     End Sub

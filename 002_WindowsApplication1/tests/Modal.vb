@@ -1,0 +1,66 @@
+' Test helper: answers the modal windows (message boxes and dialogs) that the forms open.
+Imports System.Collections.Generic
+
+Public Module Modal
+    ''' <summary>The text of every message box answered so far.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Handlers As New Queue(Of Action(Of Form))
+    Private ReadOnly Seen As New HashSet(Of Form)
+    Private WithEvents Ticker As New Timer With {.Interval = 40}
+
+    ''' <summary>
+    ''' Each modal window that opens goes to the next handler in turn; a message box with no
+    ''' handler left is answered with OK.
+    ''' </summary>
+    Public Sub Answer(ByVal ParamArray handlers() As Action(Of Form))
+        For Each h In handlers
+            Modal.Handlers.Enqueue(h)
+        Next
+        Ticker.Start()
+    End Sub
+
+    ''' <summary>A handler that answers a message box with the given button.</summary>
+    Public Function Reply(ByVal result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.DialogResult = result
+    End Function
+
+    ''' <summary>A handler that picks the given file in an open-file dialog.</summary>
+    Public Function PickFile(ByVal file As String) As Action(Of Form)
+        Return Sub(f)
+                   For Each c As Control In f.Controls
+                       Dim box = TryCast(c, ComboBox)
+                       If box IsNot Nothing AndAlso box.DropDownStyle = ComboBoxStyle.DropDown Then box.Text = file
+                   Next
+                   For Each c As Control In f.Controls
+                       If TypeOf c Is Button AndAlso c.Text = "Open" Then CType(c, Button).PerformClick()
+                   Next
+               End Sub
+    End Function
+
+    ''' <summary>Raises a control's Leave event, as moving the focus away does.</summary>
+    Public Sub Leave(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    Public Function MessageText(ByVal f As Form) As String
+        Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(field Is Nothing, Nothing, CStr(field.GetValue(f)))
+    End Function
+
+    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
+                Seen.Add(f)
+                Dim text = MessageText(f)
+                If text IsNot Nothing Then Messages.Add(text)
+                If Handlers.Count > 0 Then
+                    Handlers.Dequeue()(f)
+                ElseIf text IsNot Nothing Then
+                    f.DialogResult = DialogResult.OK
+                End If
+                Exit For
+            End If
+        Next
+    End Sub
+End Module
