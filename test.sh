@@ -7,5 +7,5 @@ for tests in 001_AstrogateStars/tests/AstrogateStars.Tests 002_WindowsApplicatio
   dotnet build -v q "$tests.vbproj"
 done
 for tests in 001_AstrogateStars/tests/AstrogateStars.Tests 002_WindowsApplication1/tests/WindowsApplication1.Tests; do
-  MONO_IOMAP=all xvfb-run -a mono "$runner" "$(dirname $tests)/bin/Debug/net48/$(basename $tests).dll"
+  MONO_IOMAP=all xvfb-run -a mono "$runner" "$(dirname $tests)/bin/Debug/net48/$(basename $tests).dll" -parallel none
 done

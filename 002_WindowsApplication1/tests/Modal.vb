@@ -37,6 +37,16 @@ Public Module Modal
                End Sub
     End Function
 
+    ''' <summary>A handler that picks the given folder in a folder dialog.</summary>
+    Public Function PickFolder(ByVal folder As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                   Dim dialog = f.GetType().GetFields(flags).First(Function(x) x.FieldType Is GetType(CommonDialog)).GetValue(f)
+                   GetType(FolderBrowserDialog).GetField("selectedPath", flags).SetValue(dialog, folder)
+                   f.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
     ''' <summary>Raises a control's Leave event, as moving the focus away does.</summary>
     Public Sub Leave(ByVal box As Control, ByVal text As String)
         box.Text = text
@@ -49,6 +59,8 @@ Public Module Modal
     End Function
 
     Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        ' A dialog object shows the same form each time it opens.
+        Seen.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                 Seen.Add(f)
