@@ -60,9 +60,6 @@ Public Class PrintConf
     End Sub
 
     Private Sub SelectOrbiter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectOrbiter.Click
-        ' The selection goes into OrbiterRootPath, the database path. Output paths are built from
-        ' RootPathText, which is reset to CurDir.
-        OrbiterRootPath = RootPathText.Text
         ' For the FBD object to update, you must reset the RootFolder property
         FolderBrowserDialog1.Reset()
 
@@ -70,9 +67,8 @@ Public Class PrintConf
         FolderBrowserDialog1.Description = "Navigate to the Orbiter root folder"
 
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            OrbiterRootPath = FolderBrowserDialog1.SelectedPath
+            RootPathText.Text = FolderBrowserDialog1.SelectedPath
         End If
-        RootPathText.Text = CurDir
     End Sub
 
     Private Sub PrintSys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintSys.Click
@@ -227,9 +223,9 @@ Public Class PrintConf
         sw.WriteLine("MaxPatchResolution = 0")
         sw.Close()
 
-        ' Any Star_Type not listed below keeps the G texture.
+        ' Any Stellar_Type not listed below keeps the G texture.
         TexFile = "SunMapG.dds"
-        Select Case nPlRow.Item("Star_Type")
+        Select Case nPlRow.Item("Stellar_Type")
             Case "O"
                 TexFile = "SunMapO.dds"
             Case "B"

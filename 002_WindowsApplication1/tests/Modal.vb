@@ -66,13 +66,27 @@ Public Module Modal
                 Seen.Add(f)
                 Dim text = MessageText(f)
                 If text IsNot Nothing Then Messages.Add(text)
+                Dim handler As Action(Of Form) = Nothing
                 If Handlers.Count > 0 Then
-                    Handlers.Dequeue()(f)
+                    handler = Handlers.Dequeue()
                 ElseIf text IsNot Nothing Then
-                    f.DialogResult = DialogResult.OK
+                    handler = Reply(DialogResult.OK)
                 End If
+                ' Run from the message loop, not from this tick, so that the windows the handler
+                ' opens are answered by later ticks.
+                f.BeginInvoke(New Action(Sub() Handle(handler, f)))
                 Exit For
             End If
         Next
+    End Sub
+
+    Private Sub Handle(ByVal handler As Action(Of Form), ByVal f As Form)
+        Try
+            If handler Is Nothing Then Throw New Exception("Unanswered window " & f.Name)
+            handler(f)
+        Catch ex As Exception
+            Messages.Add(ex.ToString())
+            f.Close()
+        End Try
     End Sub
 End Module
