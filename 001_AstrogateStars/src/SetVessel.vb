@@ -687,7 +687,7 @@ Public Class SetVessel
                 OrbitSMA.Text = ""
                 OrbitSMA.Focus()
             Else
-                OrbitSMA.Text = FormatNumber(Val(OrbitSMA.Text), 0)
+                OrbitSMA.Text = FormatNumber(Val(OrbitSMA.Text), 0, , , TriState.False)
             End If
         End If
     End Sub
