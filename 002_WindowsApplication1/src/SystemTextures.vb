@@ -338,15 +338,13 @@ Public Class SystemTextures
         ' On Add the number is assigned, not typed, so the box is locked.
         Nbr_In.ReadOnly = True
         If PlanetRadio.Checked = True Then
-            ' A new number is the row count plus one, e.g. 12 rows gives 13. Each Add click raises
-            ' the stored count again. Only Open_File sets it from the table.
-            PlanetTexCount = PlanetTexCount + 1
-            Nbr_In.Text = PlanetTexCount
+            ' A new number is the row count plus one, e.g. 12 rows gives 13. Open_File sets the
+            ' count from the table and each saved insert raises it.
+            Nbr_In.Text = PlanetTexCount + 1
         End If
 
         If MoonRadio.Checked = True Then
-            MoonTexCount = MoonTexCount + 1
-            Nbr_In.Text = MoonTexCount
+            Nbr_In.Text = MoonTexCount + 1
         End If
         add_on = True
     End Sub
@@ -391,6 +389,7 @@ Public Class SystemTextures
                     rNew("Planet_Nbr") = Nbr_In.Text.Trim
                     rNew("Planet_Type") = Type_In.Text.Trim
                     PlanetTexds.Tables("Planet_Names").Rows.Add(rNew)
+                    PlanetTexCount = PlanetTexCount + 1
                 Else
                     PlanetTexds.Tables("Planet_Names").Rows(i1)("Planet_Nbr") = Nbr_In.Text.Trim
                     PlanetTexds.Tables("Planet_Names").Rows(i1)("Planet_Type") = Type_In.Text.Trim
@@ -434,6 +433,7 @@ Public Class SystemTextures
                     rNew("Moon_Nbr") = Nbr_In.Text.Trim
                     rNew("Moon_Type") = Type_In.Text.Trim
                     MoonTexds.Tables("Moon_Names").Rows.Add(rNew)
+                    MoonTexCount = MoonTexCount + 1
                 Else
                     MoonTexds.Tables("Moon_Names").Rows(i1)("Moon_Nbr") = Nbr_In.Text.Trim
                     MoonTexds.Tables("Moon_Names").Rows(i1)("Moon_Type") = Type_In.Text.Trim
