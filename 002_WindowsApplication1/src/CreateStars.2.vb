@@ -216,4 +216,219 @@ Partial Public Class CreateStars
 
     End Sub
 
+    Private RandomGen As New Random
+
+    ''' <summary>
+    ''' Random creates MaxStarsText new systems, Custom one system from the System, Planet and Moon
+    ''' details. The last system created is shown in the panels.
+    ''' </summary>
+    Private Sub Create_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Create.Click
+        Dim Names As New DataSet
+        Dim coord As String
+
+        If TestPath(path, pathtest) = 2 Then Exit Sub
+        If Not IsNumeric(MaxStarsText.Text) OrElse Val(MaxStarsText.Text) < 1 OrElse Val(MaxStarsText.Text) <> Int(Val(MaxStarsText.Text)) Then
+            MsgBox("Not a number, please reenter")
+            Exit Sub
+        End If
+        ' The stellar type of a custom system is chosen in this list, which shows while Custom is
+        ' checked; the first Create with Custom only shows it.
+        If SelCustom.Checked And Not StellarTypeComboBox.Visible Then
+            StellarTypeComboBox.Visible = True
+            Exit Sub
+        End If
+        StellarTypeComboBox.Visible = SelCustom.Checked
+
+        con = New OleDbConnection(Nothing)
+        con.ConnectionString = "Provider=Microsoft.jet.oledb.4.0;data source='" & path & "'"
+        If SelCustom.Checked AndAlso (Not Star_CoordTextBox.Text Like "######" OrElse StarExists(Star_CoordTextBox.Text)) Then
+            MsgBox("Not a valid coordinate, please reenter.")
+            Exit Sub
+        End If
+
+        ProgressBox1.BackColor = System.Drawing.Color.DarkSalmon
+        ProgressBox1.Text = "Running"
+        OpenTable("SELECT * FROM Star_Data WHERE Stellar_Type LIKE ?", "%", Names, "Star_Data")
+        OpenTable("SELECT * FROM Planet_Names WHERE Planet_Type LIKE ?", "%", Names, "Planet_Names")
+        OpenTable("SELECT * FROM Moon_Names WHERE Moon_Type LIKE ?", "%", Names, "Moon_Names")
+        If SelCustom.Checked Then
+            CreateSystem(Star_CoordTextBox.Text, Names.Tables("Star_Data").Select("Stellar_Type = '" & Replace(StellarTypeComboBox.SelectedValue, "'", "''") & "'")(0), Names)
+        Else
+            For i As Integer = 1 To CInt(MaxStarsText.Text)
+                ' A coordinate not yet in Stars: two digits each for X, Y and Z.
+                Do
+                    coord = Format(RandomGen.Next(100), "00") & Format(RandomGen.Next(100), "00") & Format(RandomGen.Next(100), "00")
+                Loop While StarExists(coord)
+                CreateSystem(coord, Names.Tables("Star_Data").Rows(RandomGen.Next(Names.Tables("Star_Data").Rows.Count)), Names)
+            Next
+        End If
+
+        PrintConfCtrl.Visible = True
+        ProgressBox1.BackColor = System.Drawing.Color.Yellow
+        ProgressBox1.Text = "Done"
+    End Sub
+
+    ''' <summary>
+    ''' Writes one system, its Stars row, its Planets rows and their Moons rows, then shows the
+    ''' star, its first planet and the first moon.
+    ''' </summary>
+    Private Sub CreateSystem(ByVal coord As String, ByVal StarData As DataRow, ByVal Names As DataSet)
+        Dim ds As New DataSet
+        Dim StarAdapter As OleDbDataAdapter = OpenTable("SELECT * FROM Stars WHERE Star_Coord = ?", coord, ds, "Stars")
+        Dim PlanetAdapter As OleDbDataAdapter = OpenTable("SELECT * FROM Planets WHERE Star_Coord = ?", coord, ds, "Planets")
+        Dim MoonAdapter As OleDbDataAdapter = OpenTable("SELECT * FROM Moons WHERE Planet_IDX LIKE ?", coord & "%", ds, "Moons")
+        Dim Star As DataRow = ZeroRow(ds.Tables("Stars"))
+        Dim Planet As DataRow
+        Dim Moon As DataRow
+        Dim Name As String = "MS" & coord
+
+        If SelCustom.Checked Then
+            ' The form has no box for the texture numbers, so the first default ones are used.
+            BoxesToRow(Panel2, Star)
+            If Planet_IDXTextBox.Text.Trim <> "" Then
+                Planet = ZeroRow(ds.Tables("Planets"))
+                BoxesToRow(Panel3, Planet)
+                Planet("Star_Coord") = coord
+                Planet("Planet_Type") = Names.Tables("Planet_Names").Rows(0)("Planet_Nbr")
+                Planet("NbrMoons") = IIf(Moon_IDXTextBox.Text.Trim <> "", 1, 0)
+                ds.Tables("Planets").Rows.Add(Planet)
+            End If
+            If Moon_IDXTextBox.Text.Trim <> "" Then
+                Moon = ZeroRow(ds.Tables("Moons"))
+                BoxesToRow(Panel4, Moon)
+                Moon("Moon_Type") = Names.Tables("Moon_Names").Rows(0)("Moon_Nbr")
+                ds.Tables("Moons").Rows.Add(Moon)
+            End If
+        Else
+            Star("System_Name") = Name & " System"
+            Star("Star_Name") = Name
+            Star("Star_Type") = StarData("Stellar_Type") & RandomGen.Next(10) & "V"
+            Star("Mass") = StarData("Mass") * SolarMass
+            Star("Radius") = StarData("Radius") * SolarRadius
+            Star("Star_ColorR") = StarData("Star_ColorR")
+            Star("Star_ColorG") = StarData("Star_ColorG")
+            Star("Star_ColorB") = StarData("Star_ColorB")
+            For PlanetNbr As Integer = 1 To RandomGen.Next(MaxPlanet + 1)
+                Planet = ZeroRow(ds.Tables("Planets"))
+                Planet("Planet_IDX") = coord & Format(PlanetNbr, "00")
+                Planet("Star_Coord") = coord
+                Planet("Planet_Name") = Name & Chr(Asc("a") + PlanetNbr)
+                Planet("Planet_Type") = Names.Tables("Planet_Names").Rows(RandomGen.Next(Names.Tables("Planet_Names").Rows.Count))("Planet_Nbr")
+                Planet("Epoch") = Val(EpochTextBox.Text)
+                Planet("SemiMajorAxis") = VenusDist + RandomGen.NextDouble() * (PlutoDist - VenusDist)
+                Planet("Mass") = EarthMass * (0.05 + RandomGen.NextDouble() * 10)
+                Planet("Size") = SolarRadius * (0.003 + RandomGen.NextDouble() * 0.1)
+                Planet("AlbedoR") = RandomGen.NextDouble()
+                Planet("AlbedoG") = RandomGen.NextDouble()
+                Planet("AlbedoB") = RandomGen.NextDouble()
+                Planet("NbrMoons") = RandomGen.Next(MaxMoon + 1)
+                For MoonNbr As Integer = 1 To Planet("NbrMoons")
+                    Moon = ZeroRow(ds.Tables("Moons"))
+                    Moon("Moon_IDX") = Planet("Planet_IDX") & Format(MoonNbr, "00")
+                    Moon("Planet_IDX") = Planet("Planet_IDX")
+                    Moon("Moon_Name") = Planet("Planet_Name") & MoonNbr
+                    Moon("Moon_Type") = Names.Tables("Moon_Names").Rows(RandomGen.Next(Names.Tables("Moon_Names").Rows.Count))("Moon_Nbr")
+                    Moon("Epoch") = Val(EpochTextBox1.Text)
+                    Moon("SemiMajorAxis") = MoonDist * (1 - RandomGen.NextDouble())
+                    Moon("Mass") = EarthMass * (0.0001 + RandomGen.NextDouble() * 0.02)
+                    Moon("Size") = SolarRadius * (0.0003 + RandomGen.NextDouble() * 0.004)
+                    Moon("AlbedoR") = RandomGen.NextDouble()
+                    Moon("AlbedoG") = RandomGen.NextDouble()
+                    Moon("AlbedoB") = RandomGen.NextDouble()
+                    ds.Tables("Moons").Rows.Add(Moon)
+                Next
+                ds.Tables("Planets").Rows.Add(Planet)
+            Next
+        End If
+        Star("Star_Coord") = coord
+        Star("Stellar_Type") = StarData("Stellar_Type")
+        Star("NbrPlanets") = ds.Tables("Planets").Rows.Count
+        ds.Tables("Stars").Rows.Add(Star)
+
+        For Each Adapter As OleDbDataAdapter In {StarAdapter, PlanetAdapter, MoonAdapter}
+            Dim combuilder As New OleDbCommandBuilder(Adapter)
+            combuilder.QuotePrefix = "["
+            combuilder.QuoteSuffix = "]"
+        Next
+        StarAdapter.Update(ds, "Stars")
+        PlanetAdapter.Update(ds, "Planets")
+        MoonAdapter.Update(ds, "Moons")
+
+        RowToBoxes(StarData, Panel1)
+        RowToBoxes(Star, Panel2)
+        RowToBoxes(If(ds.Tables("Planets").Rows.Count > 0, ds.Tables("Planets").Rows(0), Nothing), Panel3)
+        RowToBoxes(If(ds.Tables("Moons").Rows.Count > 0, ds.Tables("Moons").Rows(0), Nothing), Panel4)
+    End Sub
+
+    Private Function StarExists(ByVal coord As String) As Boolean
+        Dim cmd As New OleDbCommand("SELECT Count(*) FROM Stars WHERE Star_Coord = ?", con)
+        cmd.Parameters.AddWithValue("Star_Coord", coord)
+        con.Open()
+        StarExists = cmd.ExecuteScalar > 0
+        con.Close()
+    End Function
+
+    Private Function OpenTable(ByVal sql As String, ByVal key As String, ByVal ds As DataSet, ByVal table As String) As OleDbDataAdapter
+        OpenTable = New OleDbDataAdapter(sql, con)
+        OpenTable.SelectCommand.Parameters.AddWithValue("Key", key)
+        OpenTable.Fill(ds, table)
+    End Function
+
+    ''' <summary>
+    ''' A new row with every column 0 (text "0", Yes/No False), so that no column is left empty.
+    ''' </summary>
+    Private Shared Function ZeroRow(ByVal table As DataTable) As DataRow
+        Dim row As DataRow = table.NewRow
+        For Each column As DataColumn In table.Columns
+            row(column) = 0
+        Next
+        Return row
+    End Function
+
+    ''' <summary>
+    ''' The boxes of a details panel are named after the columns they hold, MassTextBox2 holding
+    ''' Mass. An empty number counts as 0.
+    ''' </summary>
+    Private Shared Sub BoxesToRow(ByVal panel As Panel, ByVal row As DataRow)
+        For Each box As Control In panel.Controls
+            Dim column As String = System.Text.RegularExpressions.Regex.Replace(box.Name, "TextBox\d*$", "")
+            If TypeOf box Is TextBox AndAlso row.Table.Columns.Contains(column) Then
+                If row.Table.Columns(column).DataType Is GetType(String) Then row(column) = box.Text.Trim Else row(column) = Val(box.Text)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows a row in the panel's boxes, or empties them when there is no row.
+    ''' </summary>
+    Private Shared Sub RowToBoxes(ByVal row As DataRow, ByVal panel As Panel)
+        For Each box As Control In panel.Controls
+            Dim column As String = System.Text.RegularExpressions.Regex.Replace(box.Name, "TextBox\d*$", "")
+            If TypeOf box Is TextBox AndAlso (row Is Nothing OrElse row.Table.Columns.Contains(column)) Then
+                box.Text = If(row Is Nothing, "", CStr(row(column)))
+            End If
+        Next
+    End Sub
+
+    Private Sub PrintConfCtrl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintConfCtrl.Click
+
+        Dim newForm As New PrintConf(Star_CoordTextBox.Text, OrbiterRootPath, path)
+        Me.Hide()
+        newForm.ShowDialog()
+        Me.Show()
+
+    End Sub
+
+    Private Shared Function TestPath(ByVal path As String, ByVal pathtest As String) As Integer
+        Dim temp As Integer = 1
+        If path = "" Then
+            MsgBox("No file selected")
+            temp = 2
+        ElseIf StrComp(pathtest, "MultiStarOrbiter.mdb", CompareMethod.Text) <> 0 Then
+            MsgBox("Not an MultiStarOrbiter file")
+            temp = 2
+        End If
+        Return temp
+    End Function
+
 End Class
