@@ -1,7 +1,7 @@
 ' Test helper: a startup folder as start.sh prepares it: the simulator's stand-in, a database
 ' made from the shipped SQL with sqlite3, and MultiStarOrbiter.ini naming both.
 Public Class Workspace
-    Public Shared ReadOnly Root As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
+    Public Shared ReadOnly Root As String = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Workspace).Assembly.Location), "../../../../.."))
     Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "MultiStarTest" & Guid.NewGuid().ToString("N"))
     Public ReadOnly Orbiter As String = IO.Path.Combine(Folder, "Orbiter")
     Public ReadOnly Database As String = IO.Path.Combine(Folder, "MultiStarOrbiter.mdb")
