@@ -399,12 +399,13 @@ Partial Public Class CreateStars
     End Sub
 
     ''' <summary>
-    ''' Shows a row in the panel's boxes, or empties them when there is no row.
+    ''' Shows a row in the panel's boxes, or empties them when there is no row. The Epoch boxes keep
+    ''' what the user set, as the next systems take their epoch from them.
     ''' </summary>
     Private Shared Sub RowToBoxes(ByVal row As DataRow, ByVal panel As Panel)
         For Each box As Control In panel.Controls
             Dim column As String = System.Text.RegularExpressions.Regex.Replace(box.Name, "TextBox\d*$", "")
-            If TypeOf box Is TextBox AndAlso (row Is Nothing OrElse row.Table.Columns.Contains(column)) Then
+            If TypeOf box Is TextBox AndAlso column <> "Epoch" AndAlso (row Is Nothing OrElse row.Table.Columns.Contains(column)) Then
                 box.Text = If(row Is Nothing, "", CStr(row(column)))
             End If
         Next
