@@ -64,6 +64,9 @@ Public Module Modal
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                 Seen.Add(f)
+                ' The forms' code does not dispose its dialogs; finalized at exit, they would call
+                ' GDI+ after it has shut down.
+                GC.SuppressFinalize(f)
                 Dim text = MessageText(f)
                 If text IsNot Nothing Then Messages.Add(text)
                 Dim handler As Action(Of Form) = Nothing
