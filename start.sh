@@ -10,7 +10,7 @@ case "$1" in
   *) echo "usage: bash start.sh 001|002"; exit 2 ;;
 esac
 exe=$(dirname $project)/bin/Debug/net48/$(basename $project).exe
-[ -f "$exe" ] || dotnet build -v q "$project.vbproj"
+dotnet build -v q "$project.vbproj" > /dev/null
 mkdir -p run
 [ -d run/Orbiter ] || cp -r stubs/Orbiter run/Orbiter
 [ -f run/MultiStarOrbiter.mdb ] || sqlite3 run/MultiStarOrbiter.mdb < 002_WindowsApplication1/src/MultiStarOrbiter.sql
