@@ -137,8 +137,8 @@ Public Class SetVessel
         ' still v long.
         RPOS = MUL(RPOS, Euler_Rot)
         RVEL = MUL(RVEL, Euler_Rot)
-        RPOS_Out.Text = FormatNumber(RPOS.x, 2) & " " & FormatNumber(RPOS.y, 2) & " " & FormatNumber(RPOS.z, 2)
-        RVEL_Out.Text = FormatNumber(RVEL.x, 2) & " " & FormatNumber(RVEL.y, 2) & " " & FormatNumber(RVEL.z, 2)
+        RPOS_Out.Text = FormatNumber(RPOS.x, 2, , , TriState.False) & " " & FormatNumber(RPOS.y, 2, , , TriState.False) & " " & FormatNumber(RPOS.z, 2, , , TriState.False)
+        RVEL_Out.Text = FormatNumber(RVEL.x, 2, , , TriState.False) & " " & FormatNumber(RVEL.y, 2, , , TriState.False) & " " & FormatNumber(RVEL.z, 2, , , TriState.False)
         ' ScenWrite_Click reads r, µ, a and Euler_Rot as set above, so the write button only
         ' appears after a calculation has run.
         ScenWrite.Visible = True
@@ -329,7 +329,7 @@ Public Class SetVessel
                 LineOut = "  System " & System_In.Text
             End If
             If Mid(LineIn, 1, 8) = "Date MJD" Then
-                LineOut = "  Date MJD  " & FormatNumber(MJD_Input, 10)
+                LineOut = "  Date MJD  " & FormatNumber(MJD_Input, 10, , , TriState.False)
             End If
             If Mid(LineIn, 1, 3) = "REF" Then
                 LineOut = "  REF " & Orbiting_Body.Text
@@ -354,7 +354,7 @@ Public Class SetVessel
                 TempPos.y = 0
                 TempPos.z = 0
                 TempPos = MUL(TempPos, Euler_Rot)
-                LineOut = "  RPOS " & FormatNumber(TempPos.x, 2) & " " & FormatNumber(TempPos.y, 2) & " " & FormatNumber(TempPos.z, 2) 'RPOS
+                LineOut = "  RPOS " & FormatNumber(TempPos.x, 2, , , TriState.False) & " " & FormatNumber(TempPos.y, 2, , , TriState.False) & " " & FormatNumber(TempPos.z, 2, , , TriState.False) 'RPOS
                 OutStream.WriteLine(LineOut)
                 ' Other vessels keep the chosen semi-major axis a at their own radius. Once XVal
                 ' passes 2a, the square root argument is negative and the result is NaN.
@@ -363,7 +363,7 @@ Public Class SetVessel
                 TempVel.y = 0
                 TempVel.z = SMAtemp
                 TempVel = MUL(TempVel, Euler_Rot)
-                LineOut = "  RVEL " & FormatNumber(TempVel.x, 2) & " " & FormatNumber(TempVel.y, 2) & " " & FormatNumber(TempVel.z, 2) 'RVEL
+                LineOut = "  RVEL " & FormatNumber(TempVel.x, 2, , , TriState.False) & " " & FormatNumber(TempVel.y, 2, , , TriState.False) & " " & FormatNumber(TempVel.z, 2, , , TriState.False) 'RVEL
 
             End If
             If Mid(LineIn, 1, 4) = "RPOS" And StartLog = False Then
@@ -372,7 +372,7 @@ Public Class SetVessel
                 TempPos.y = 0
                 TempPos.z = 0
                 TempPos = MUL(TempPos, Euler_Rot)
-                LineOut = "  RPOS " & FormatNumber(TempPos.x, 2) & " " & FormatNumber(TempPos.y, 2) & " " & FormatNumber(TempPos.z, 2) 'RPOS
+                LineOut = "  RPOS " & FormatNumber(TempPos.x, 2, , , TriState.False) & " " & FormatNumber(TempPos.y, 2, , , TriState.False) & " " & FormatNumber(TempPos.z, 2, , , TriState.False) 'RPOS
             End If
             If Mid(LineIn, 1, 4) = "RPOS" And StartLog = True Then
                 LineOut = "  RPOS " & RPOS_Out.Text
@@ -386,7 +386,7 @@ Public Class SetVessel
                 TempVel.y = 0
                 TempVel.z = SMAtemp
                 TempVel = MUL(TempVel, Euler_Rot)
-                LineOut = "  RVEL " & FormatNumber(TempVel.x, 2) & " " & FormatNumber(TempVel.y, 2) & " " & FormatNumber(TempVel.z, 2) 'RVEL
+                LineOut = "  RVEL " & FormatNumber(TempVel.x, 2, , , TriState.False) & " " & FormatNumber(TempVel.y, 2, , , TriState.False) & " " & FormatNumber(TempVel.z, 2, , , TriState.False) 'RVEL
             End If
 
             If Mid(LineIn, 1, 3) = "END" And StartLog = True Then

@@ -2,7 +2,7 @@
 Public Class VesselTests
 
     Private Shared Function Vector(ByVal text As String) As Double()
-        Return text.Split(" "c).Select(Function(x) Double.Parse(x, Globalization.CultureInfo.CurrentCulture)).ToArray()
+        Return text.Split(" "c).Select(Function(x) Double.Parse(x, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture)).ToArray()
     End Function
 
     <Fact>
@@ -56,11 +56,15 @@ Public Class VesselTests
         Assert.Equal(0, position(0) * velocity(0) + position(1) * velocity(1) + position(2) * velocity(2), 3)
 
         Dim lines = IO.File.ReadAllLines(work.Orbiter & "/Scenarios/SampleMod.scn")
-        Assert.Equal({"  System Alpha System", "  Date MJD  " & FormatNumber(51544.5, 10), "  Ship GL-01"}, {lines(5), lines(6), lines(10)})
-        Assert.Equal({"GL-01:DeltaGlider", "  STATUS Orbiting Alphab", "  RPOS " & rpos, "  RVEL " & rvel, "  AFCMODE 7", "END", "SH-02:ShuttleA", "  STATUS Landed Alphab"}, lines.Skip(14).Take(8))
+        Assert.Equal({"  System Alpha System", "  Ship GL-01"}, {lines(5), lines(10)})
+        Assert.Equal(51544.5, Vector(lines(6).Substring(12)).Single())
+        Assert.Equal({"GL-01:DeltaGlider", "  STATUS Orbiting Alphab", "  AFCMODE 7", "END", "SH-02:ShuttleA", "  STATUS Landed Alphab"}, lines.Skip(14).Take(8).Where(Function(l) Not l.StartsWith("  R")))
+        Assert.Equal(position, Vector(lines(16).Substring(7)))
+        Assert.Equal(velocity, Vector(lines(17).Substring(7)))
         Dim other = Vector(lines(22).Substring(7))
+        Dim otherVelocity = Vector(lines(23).Substring(7))
         Assert.Equal(6771050, Math.Sqrt(other.Sum(Function(x) x * x)), 0)
-        Assert.StartsWith("  RVEL ", lines(23))
+        Assert.Equal(0, other(0) * otherVelocity(0) + other(1) * otherVelocity(1) + other(2) * otherVelocity(2), 1)
         Assert.Equal({"END", "END_SHIPS"}, lines.Skip(24))
         menu.Dispose()
     End Sub
