@@ -88,9 +88,10 @@ Public Class Astrogate_Dialog
 
         ' XY course is measured from +Y: +Y is 0, +X is 90, -Y is 180 and -X is 270. These Ifs are
         ' not exclusive, so a later match overwrites XY_Course. RadAzBase keeps the value from the
-        ' last atan branch that ran, or 0 if none did.
+        ' last branch that set it, or 0 if none did; for a move along one axis it is the angle from
+        ' X that the Next offset below needs. Atan2 gives 0, not NaN, when X and Y do not change.
         If Val(X2_In.Text) >= Val(X1_In.Text) And Val(Y2_In.Text) >= Val(Y1_In.Text) Then
-            RadAzBase = Math.Atan(Length_X / Length_Y)
+            RadAzBase = Math.Atan2(Length_X, Length_Y)
             XY_Course = RadAzBase * ToDegrees
 
             Dim Length_XY As Double = Length_Y / (Math.Acos(RadAzBase))
@@ -99,6 +100,7 @@ Public Class Astrogate_Dialog
         ' set there.
         If Val(X2_In.Text) > Val(X1_In.Text) And Val(Y2_In.Text) = Val(Y1_In.Text) Then
             XY_Course = 90
+            RadAzBase = 0
 
             Dim Length_XY As Double = Length_X
         End If
@@ -111,6 +113,7 @@ Public Class Astrogate_Dialog
         End If
         If Val(X2_In.Text) = Val(X1_In.Text) And Val(Y2_In.Text) < Val(Y1_In.Text) Then
             XY_Course = 180
+            RadAzBase = Math.PI / 2
 
             Dim Length_XY As Double = Length_Y
         End If
@@ -133,15 +136,16 @@ Public Class Astrogate_Dialog
         End If
         If Val(X2_In.Text) = Val(X1_In.Text) And Val(Y2_In.Text) > Val(Y1_In.Text) Then
             XY_Course = 0
+            RadAzBase = Math.PI / 2
 
             Dim Length_XY As Double = Length_Y
         End If
 
         ' XZ course is measured from +X: +X is 0, -Z is 90, -X is 180 and +Z is 270. As with XY,
-        ' later matching branches overwrite earlier ones. RadElevBase stays 0 when no atan branch
-        ' runs.
+        ' later matching branches overwrite earlier ones. RadElevBase, the angle from Z, stays 0
+        ' when no branch sets it.
         If Val(X2_In.Text) >= Val(X1_In.Text) And Val(Z2_In.Text) >= Val(Z1_In.Text) Then
-            RadElevBase = Math.Atan(Length_X / Length_Z)
+            RadElevBase = Math.Atan2(Length_X, Length_Z)
             XZ_Course = RadElevBase * ToDegrees + 270
 
             Dim Length_XZ As Double = Length_Z / (Math.Acos(RadElevBase))
@@ -171,6 +175,7 @@ Public Class Astrogate_Dialog
         End If
         If Val(X2_In.Text) < Val(X1_In.Text) And Val(Z2_In.Text) = Val(Z1_In.Text) Then
             XZ_Course = 180
+            RadElevBase = Math.PI / 2
 
             Dim Length_XZ As Double = Length_X
         End If
@@ -185,6 +190,8 @@ Public Class Astrogate_Dialog
 
             Dim Length_XZ As Double = Length_Z
         End If
+        ' A move along Y alone lies wholly in the XY plane.
+        If Length_X = 0 And Length_Z = 0 Then RadElevBase = Math.PI / 2
 
         Tot_Dist.Text = FormatNumber(Length_3d, 3)
         XY_Course_Out.Text = FormatNumber(XY_Course, 3)
@@ -300,12 +307,18 @@ Public Class Astrogate_Dialog
 
 
     ''' <summary>
-    ''' A valid entry is shown as a whole number, and an empty one becomes 0. Anything else is
-    ''' cleared and focus is kept here.
+    ''' A number from 0 to 99, as the CurCoord layout needs, is shown as a whole number, and an
+    ''' empty entry becomes 0. Anything else is cleared and focus is kept here.
     ''' </summary>
     Private Sub X1_In_Exit(sender As System.Object, e As System.EventArgs) Handles X1_In.Leave
         If IsNumeric(X1_In.Text) Then
-            X1_In.Text = FormatNumber(Val(X1_In.Text), 0)
+            If (Val(X1_In.Text) < 0 Or Val(X1_In.Text) > 99) Then
+                MsgBox("A number between 0 and 99 inclusive is needed.")
+                X1_In.Text = ""
+                X1_In.Focus()
+            Else
+                X1_In.Text = FormatNumber(Val(X1_In.Text), 0)
+            End If
         ElseIf X1_In.Text = "" Then
             X1_In.Text = FormatNumber(0, 0)
         Else
@@ -317,7 +330,13 @@ Public Class Astrogate_Dialog
 
     Private Sub Y1_In_Exit(sender As System.Object, e As System.EventArgs) Handles Y1_In.Leave
         If IsNumeric(Y1_In.Text) Then
-            Y1_In.Text = FormatNumber(Val(Y1_In.Text), 0)
+            If (Val(Y1_In.Text) < 0 Or Val(Y1_In.Text) > 99) Then
+                MsgBox("A number between 0 and 99 inclusive is needed.")
+                Y1_In.Text = ""
+                Y1_In.Focus()
+            Else
+                Y1_In.Text = FormatNumber(Val(Y1_In.Text), 0)
+            End If
         ElseIf Y1_In.Text = "" Then
             Y1_In.Text = FormatNumber(0, 0)
         Else
@@ -329,7 +348,13 @@ Public Class Astrogate_Dialog
 
     Private Sub Z1_In_Exit(sender As System.Object, e As System.EventArgs) Handles Z1_In.Leave
         If IsNumeric(Z1_In.Text) Then
-            Z1_In.Text = FormatNumber(Val(Z1_In.Text), 0)
+            If (Val(Z1_In.Text) < 0 Or Val(Z1_In.Text) > 99) Then
+                MsgBox("A number between 0 and 99 inclusive is needed.")
+                Z1_In.Text = ""
+                Z1_In.Focus()
+            Else
+                Z1_In.Text = FormatNumber(Val(Z1_In.Text), 0)
+            End If
         ElseIf Z1_In.Text = "" Then
             Z1_In.Text = FormatNumber(0, 0)
         Else

@@ -79,7 +79,8 @@ Public Class Get_Scenario_Dialog
         Dim L As Integer
         Dim ScanShip As Boolean
         ScanShip = False
-        Ls = Trim(ScenName.Text)
+        ' A chosen file's name is taken without its extension, so a second click lists it again.
+        Ls = Trim(System.IO.Path.GetFileNameWithoutExtension(ScenName.Text))
         OpenFileDialog1.Title = "Please Select a File"
         ' Set OrbiterLoc without a trailing backslash, e.g. "C:\Sim" gives "C:\Sim\Scenarios".
         OpenFileDialog1.InitialDirectory = OrbiterRootPath & path
@@ -104,8 +105,8 @@ Public Class Get_Scenario_Dialog
                 L = Len(sLine)
                 For i = 1 To L
                     ' A colon splits a ship line into the ship name before it and the module after
-                    ' it. BEGIN_SHIPS or END sets ScanShip, and declining a ship clears it, so the
-                    ' declined ship's block is skipped until its END.
+                    ' it. BEGIN_SHIPS or END sets ScanShip, and declining a ship or END_SHIPS clears
+                    ' it, so the declined ship's block is skipped until its END.
                     If Mid(sLine, i, 1) = ":" And ScanShip Then
                         ShipName.Text = Mid(sLine, 1, i - 1)
                         ' Mid clamps the length L to what remains, so this takes the rest of the
@@ -131,6 +132,7 @@ Public Class Get_Scenario_Dialog
                 Else
                     If sLine = "END" Then ScanShip = True
                     If sLine = "BEGIN_SHIPS" Then ScanShip = True
+                    If sLine = "END_SHIPS" Then ScanShip = False
                 End If
 
             Loop

@@ -28,6 +28,7 @@ Public Class MultiStarMenu
             Dest_Coord.Text() = NewSys.DestCoord()
             DestLoc = NewSys.DestCoord()
         End If
+        NewSys.Dispose()
 
     End Sub
 
@@ -45,6 +46,7 @@ Public Class MultiStarMenu
             Dest_Coord.Text() = EditSys.Location_Out()
             DestLoc = EditSys.Location_Out()
         End If
+        EditSys.Dispose()
 
     End Sub
 
@@ -111,9 +113,8 @@ Public Class MultiStarMenu
                 path = infile1.ReadLine()
                 Dim TempLen As Integer = Len(path)
                 ' Keeps the last 20 characters of the path. A 30-character path gives characters
-                ' 11 to 30. The path needs at least 20 characters, or Mid's start index falls
-                ' below 1.
-                pathtest = Mid(path, TempLen - 19, 20)
+                ' 11 to 30; a shorter one is kept whole, as the Max keeps Mid's start index at 1.
+                pathtest = Mid(path, Math.Max(TempLen - 19, 1), 20)
                 I = I + 1
             End If
             If str1 = "[Current Location]" Then
@@ -174,6 +175,7 @@ Public Class MultiStarMenu
         Me.Hide()
         VesselSet.ShowDialog()
         Me.Show()
+        VesselSet.Dispose()
 
     End Sub
 End Class

@@ -288,8 +288,8 @@ Partial Public Class SearchStars_Dialog
         ' themselves.
         con.Close()
 
-        ' This runs after the loop, so Next is shown whenever more than one system matched.
-        If StarCount > 1 Then
+        ' This runs after the loop, so Next is shown whenever a later system matched.
+        If CurntStar < StarCount - 1 Then
             NextStar.Visible = True
             Label12.Visible = True
         End If

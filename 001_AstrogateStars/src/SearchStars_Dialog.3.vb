@@ -78,6 +78,7 @@ Partial Public Class SearchStars_Dialog
         If StarCount = 0 Then
             MsgBox("Nothing found for selection")
             ClearStars()
+            con.Close()
             Exit Sub
         End If
 
@@ -115,6 +116,7 @@ Partial Public Class SearchStars_Dialog
             '===============================================================================
             If i = 0 Then
                 MsgBox("Nothing with in the range set was found.")
+                con.Close()
                 Exit Sub
             End If
 
@@ -174,9 +176,8 @@ Partial Public Class SearchStars_Dialog
         ' Show call above.
         con.Close()
 
-        ' After a search that shows a star, the Next arrow is shown whenever more than one star
-        ' matched.
-        If StarCount > 1 Then
+        ' After a search that shows a star, the Next arrow is shown while a later star matched.
+        If CurntStar < StarCount - 1 Then
             NextStar.Visible = True
             Label12.Visible = True
         End If
@@ -236,6 +237,7 @@ Partial Public Class SearchStars_Dialog
         If StarCount = 0 Then
             MsgBox("Nothing found for selection")
             ClearStars()
+            con.Close()
             Exit Sub
         End If
 
@@ -269,6 +271,7 @@ Partial Public Class SearchStars_Dialog
             '===============================================================================
             If i = 0 Then
                 MsgBox("Nothing with in the range set was found.")
+                con.Close()
                 Exit Sub
             End If
 
@@ -312,7 +315,7 @@ Partial Public Class SearchStars_Dialog
 
         con.Close()
 
-        If StarCount > 1 Then
+        If CurntStar < StarCount - 1 Then
             NextStar.Visible = True
             Label12.Visible = True
         End If
@@ -376,6 +379,7 @@ Partial Public Class SearchStars_Dialog
         If StarCount = 0 Then
             MsgBox("Nothing found for selection")
             ClearStars()
+            con.Close()
             Exit Sub
         End If
 
@@ -409,6 +413,7 @@ Partial Public Class SearchStars_Dialog
             '===============================================================================
             If i = 0 Then
                 MsgBox("Nothing with in the range set was found.")
+                con.Close()
                 Exit Sub
             End If
 

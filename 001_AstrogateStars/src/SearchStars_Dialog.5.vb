@@ -108,7 +108,7 @@ Partial Public Class SearchStars_Dialog
 
     Private Sub ClearMoons()
 
-        ' Moon_IDXTextBox is not cleared here and keeps the last moon index shown.
+        Moon_IDXTextBox.Text = ""
         Moon_NameTextBox.Text = ""
         Moon_TypeTextBox.Text = ""
         SemiMajorAxisTextBox1.Text = ""
@@ -161,6 +161,7 @@ Partial Public Class SearchStars_Dialog
         Me.Hide()
         PrintSCN.ShowDialog()
         Me.Show()
+        PrintSCN.Dispose()
 
     End Sub
 
@@ -251,13 +252,13 @@ Partial Public Class SearchStars_Dialog
         ' used. A DBNull Bolo_Mag fails the conversion to Double.
         Lstar = ds.Tables("Star_Data").Rows(0)("Bolo_Mag")
         ' LSun and Astro_Unit must be set before this runs. If Astro_Unit is 0, the Double
-        ' divisions below give Infinity or NaN rather than throwing. Example: Lstar = LSun + 2.5
-        ' gives (2.5 / -2.5) * 10 = -10, and Math.Abs makes it 10, so the Sqrt arguments below are
-        ' never negative.
-        Abs_Mag = Math.Abs(10 * ((Lstar - LSun) / -2.5))
+        ' divisions below give Infinity or NaN rather than throwing. Abs_Mag is the luminosity in
+        ' suns: Lstar = LSun - 2.5 gives 10 ^ (-2.5 / -2.5) = 10, Lstar = LSun gives 1, so the Sqrt
+        ' arguments below are never negative.
+        Abs_Mag = Math.Abs(10 ^ ((Lstar - LSun) / -2.5))
         ' Example: with Abs_Mag = 10, the inner bound is Sqrt(10 / 1.1) ≈ 3.015 and the outer is
-        ' Sqrt(10 / 0.53) ≈ 4.344. Because 1.1 > 0.53, inner is always at most outer, and both are
-        ' 0 when Lstar equals LSun.
+        ' Sqrt(10 / 0.53) ≈ 4.344. Because 1.1 > 0.53, inner is always at most outer; for the Sun
+        ' they are about 0.95 and 1.37.
         Inner_Boundry = Math.Sqrt(Abs_Mag / 1.1) * Astro_Unit
         ' The text boxes show the unscaled value, while Inner_Boundry and Outer_Boundry are
         ' multiplied by Astro_Unit. Str adds a leading space for non-negative numbers.
@@ -303,7 +304,7 @@ Partial Public Class SearchStars_Dialog
         DestLoc = Star_CoordTextBox.Text
         ID_Out = Star_CoordTextBox.Text
         ' This overwrites the coordinates, so for ID_Type "M" ID_Out holds Moon_IDXTextBox, which
-        ' ClearMoons does not reset.
+        ' ClearMoons empties.
         ID_Out = Moon_IDXTextBox.Text
         ID_Type = "M"
 

@@ -293,7 +293,8 @@ Public Class SetVessel
         Dim SMAtemp As Double
 
         ' Relies on Date_In holding text that converts to a Date, which Date_In_exit checks when
-        ' the field is left.
+        ' the field is left; a box never visited is empty and, as there, means the current time.
+        If Date_In.Text = "" Then Date_In.Text = FormatDateTime(Now(), DateFormat.GeneralDate)
         ydate = Date_In.Text
         ' Divides the whole seconds since the Modified Julian Date epoch by 86,400 to get days, so
         ' an input 36 hours after the epoch gives 1.5.
@@ -346,9 +347,13 @@ Public Class SetVessel
                 LineOut = "  STATUS Landed " & Orbiting_Body.Text
             End If
             ' One ELEMENTS line becomes two lines. The RPOS line is written here, and the RVEL
-            ' line is written by the shared WriteLine below. This happens both inside and outside
-            ' the selected vessel's block.
-            If Mid(LineIn, 1, 8) = "ELEMENTS" Then
+            ' line is written by the shared WriteLine below. Inside the selected vessel's block
+            ' they take the values shown in the form.
+            If Mid(LineIn, 1, 8) = "ELEMENTS" And StartLog = True Then
+                OutStream.WriteLine("  RPOS " & RPOS_Out.Text)
+                LineOut = "  RVEL " & RVEL_Out.Text
+            End If
+            If Mid(LineIn, 1, 8) = "ELEMENTS" And StartLog = False Then
                 XVal = XVal + 50
                 TempPos.x = XVal
                 TempPos.y = 0
@@ -704,13 +709,14 @@ Public Class SetVessel
             ' hour, 11-12 minute, 13-14 second, then AM or PM.
             If IsNumeric(Mid(Time_In, 1, 14)) And Len(Time_In) = 16 And (Mid(Time_In, 15, 1) = "A" Or Mid(Time_In, 15, 1) = "P") And Mid(Time_In, 16, 1) = "M" Then
                 OutDate = (Mid(Time_In, 1, 2) & "/" & Mid(Time_In, 3, 2) & "/" & Mid(Time_In, 5, 4) & " " & Mid(Time_In, 9, 2) & ":" & Mid(Time_In, 11, 2) & ":" & Mid(Time_In, 13, 2) & " " & Mid(Time_In, 15, 2))
-                TimeInTest = CDate(OutDate)
+                ' Tested again as typed text, so an impossible month or day is refused, not thrown.
+                TimeInTest = TimeInTest(OutDate)
             Else
                 ' The fifteen-character form ends in only A or P, and the M is added before
                 ' conversion.
                 If IsNumeric(Mid(Time_In, 1, 14)) And Len(Time_In) = 15 And (Mid(Time_In, 15, 1) = "A" Or Mid(Time_In, 15, 1) = "P") Then
                     OutDate = (Mid(Time_In, 1, 2) & "/" & Mid(Time_In, 3, 2) & "/" & Mid(Time_In, 5, 4) & " " & Mid(Time_In, 9, 2) & ":" & Mid(Time_In, 11, 2) & ":" & Mid(Time_In, 13, 2) & " " & Mid(Time_In, 15, 1) & "M")
-                    TimeInTest = CDate(OutDate)
+                    TimeInTest = TimeInTest(OutDate)
                 Else
                     MsgBox("Not a valid Log Number, use MM/DD/YYY HH:MM:SS xM or MMDDYYYYHHMMSSxM")
                     TimeInTest = #1/1/1900 12:00:01 AM#

@@ -11,6 +11,14 @@ Public Class MenuTests
         Assert.True(menu.CreateSys.Visible And menu.EditSys.Visible)
         menu.Dispose()
 
+        IO.File.WriteAllLines(work.Ini, {"[Orbiter Root Directory]", work.Orbiter, "[MultiStarOrbiter Root Directory]", "x.mdb"})
+        Modal.Answer()
+        menu = New MultiStarMenu
+        menu.Show()
+        Assert.False(menu.CreateSys.Visible Or menu.EditSys.Visible)
+        Assert.Equal("MultiStarOrbiter database not found: x.mdb", Modal.Messages.Last())
+        menu.Dispose()
+
         IO.File.Delete(work.Ini)
         menu = New MultiStarMenu
         menu.Show()
@@ -44,16 +52,31 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub AstrogateStepsAlongASingleAxis()
+        Dim steps As New List(Of String)
+        For Each destination In {"201010", "001010", "102010", "100010", "101020", "101000"}
+            Dim nav As New Astrogate_Dialog With {.CurCoord = "101010", .DestCoord = destination}
+            nav.Show()
+            nav.Range_In.Text = "5"
+            nav.CalcAng.PerformClick()
+            steps.Add(nav.Next_X.Text & "," & nav.Next_Y.Text & "," & nav.Next_Z.Text)
+            nav.Dispose()
+        Next
+        Assert.Equal({"15,10,10", "5,10,10", "10,15,10", "10,5,10", "10,10,15", "10,10,5"}, steps)
+    End Sub
+
+    <Fact>
     Public Sub AstrogateRefusesBadEntries()
         Dim nav As New Astrogate_Dialog With {.CurCoord = "101010", .DestCoord = "131422"}
         nav.Show()
         Modal.Messages.Clear()
         Modal.Answer()
         Modal.Leave(nav.X1_In, "abc")
+        Modal.Leave(nav.Y1_In, "100")
         Modal.Leave(nav.Z2_In, "120")
         Modal.Leave(nav.XY_Hdg, "360")
         Modal.Leave(nav.Range_In, "7")
-        Assert.Equal({"X1 point value is not a number, please reenter.", "A number between 0 and 99 inclusive is needed.",
+        Assert.Equal({"X1 point value is not a number, please reenter.", "A number between 0 and 99 inclusive is needed.", "A number between 0 and 99 inclusive is needed.",
                       "Not a valid heading, please reenter.", "Not a valid Range, please reenter."}, Modal.Messages)
         nav.Dispose()
     End Sub

@@ -3,7 +3,7 @@ Public Class SearchTests
     Private ReadOnly Work As New Workspace("505050", "505050")
 
     Public Sub New()
-        Work.AddStar("505152", "Alpha", "K", "K5V", 2, 2, 2.0E+11)
+        Work.AddStar("505152", "Alpha", "K", "K5V", 2, 2, 3.5E+10)
         Work.AddStar("545454", "Beta", "G", "G2V", 0, 0)
         Work.AddStar("555050", "Gamma", "G", "G2V", 1, 0)
         Modal.Messages.Clear()
@@ -133,7 +133,7 @@ Public Class SearchTests
             Assert.True(IO.File.Exists(config & body & ".cfg"), body)
         Next
         Dim planet = IO.File.ReadAllText(config & "Alphac.cfg")
-        Assert.Contains("SemiMajorAxis = 400000000000", planet)
+        Assert.Contains("SemiMajorAxis = 70000000000", planet)
         Assert.Contains("AtmPressure0 = 101325", planet)
         Assert.DoesNotContain("Ring Parameters", planet)
         Assert.Equal("K", IO.File.ReadAllText(Work.Orbiter & "/Textures/SunMap.dds"))

@@ -14,6 +14,7 @@ Public Class VesselTests
         menu.Show()
         Dim seen As New List(Of String)
         Dim rpos, rvel As String
+        Dim first, second As String()
         Modal.Answer(Sub(f)
                          Dim vessel = CType(f, SetVessel)
                          Modal.Answer(Sub(s)
@@ -43,11 +44,22 @@ Public Class VesselTests
                          rpos = vessel.RPOS_Out.Text
                          rvel = vessel.RVEL_Out.Text
                          vessel.ScenWrite.PerformClick()
+                         first = IO.File.ReadAllLines(work.Orbiter & "/Scenarios/SampleMod.scn")
+                         ' The other ship, whose state is ELEMENTS, and a date box never filled.
+                         Modal.Answer(Sub(s)
+                                          Modal.Answer(Modal.PickFile(work.Orbiter & "/Scenarios/Sample.scn"), Modal.Reply(DialogResult.No), Modal.Reply(DialogResult.Yes))
+                                          CType(s, Get_Scenario_Dialog).GetScen.PerformClick()
+                                          CType(s, Get_Scenario_Dialog).OK_Button.PerformClick()
+                                      End Sub)
+                         vessel.GetScen.PerformClick()
+                         vessel.Date_In.Text = ""
+                         vessel.ScenWrite.PerformClick()
+                         second = IO.File.ReadAllLines(work.Orbiter & "/Scenarios/SampleMod.scn")
                          vessel.Close()
                      End Sub)
         menu.VesselConf.PerformClick()
         Assert.Equal({"Alpha System|Alphab|6371000|5.9736E+24|True", "Sample.scn|GL-01|DeltaGlider|True"}, seen)
-        Assert.Equal({"Use this ship?"}, Modal.Messages)
+        Assert.Equal({"Planet within HGZ.", "Use this ship?", "Use this ship?", "Use this ship?"}, Modal.Messages)
 
         Dim position = Vector(rpos)
         Dim velocity = Vector(rvel)
@@ -55,7 +67,7 @@ Public Class VesselTests
         Assert.InRange(Math.Sqrt(velocity.Sum(Function(x) x * x)), 7660, 7680)
         Assert.Equal(0, position(0) * velocity(0) + position(1) * velocity(1) + position(2) * velocity(2), 3)
 
-        Dim lines = IO.File.ReadAllLines(work.Orbiter & "/Scenarios/SampleMod.scn")
+        Dim lines = first
         Assert.Equal({"  System Alpha System", "  Ship GL-01"}, {lines(5), lines(10)})
         Assert.Equal(51544.5, Vector(lines(6).Substring(12)).Single())
         Assert.Equal({"GL-01:DeltaGlider", "  STATUS Orbiting Alphab", "  AFCMODE 7", "END", "SH-02:ShuttleA", "  STATUS Landed Alphab"}, lines.Skip(14).Take(8).Where(Function(l) Not l.StartsWith("  R")))
@@ -66,7 +78,34 @@ Public Class VesselTests
         Assert.Equal(6771050, Math.Sqrt(other.Sum(Function(x) x * x)), 0)
         Assert.Equal(0, other(0) * otherVelocity(0) + other(1) * otherVelocity(1) + other(2) * otherVelocity(2), 1)
         Assert.Equal({"END", "END_SHIPS"}, lines.Skip(24))
+
+        lines = second
+        Dim today = (Date.Now - #11/17/1858#).TotalDays
+        Assert.InRange(Vector(lines(6).Substring(12)).Single(), today - 0.001, today + 0.001)
+        Assert.Equal(6771050, Math.Sqrt(Vector(lines(16).Substring(7)).Sum(Function(x) x * x)), 0)
+        Assert.Equal({"SH-02:ShuttleA", "  RPOS " & rpos, "  RVEL " & rvel}, {lines(20), lines(22), lines(23)})
         menu.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub GetScenarioOffersOnlyTheShipListAndListsTheChosenFileAgain()
+        Dim work As New Workspace()
+        IO.File.AppendAllText(work.Orbiter & "/Scenarios/Sample.scn", vbLf & "BEGIN_HUD" & vbLf & "  TYPE Orbit" & vbLf & "END_HUD" & vbLf)
+        Dim scenario As New Get_Scenario_Dialog With {.OrbiterLoc = work.Orbiter}
+        scenario.Show()
+        Modal.Messages.Clear()
+        Modal.Answer(Modal.PickFile(work.Orbiter & "/Scenarios/Sample.scn"), Modal.Reply(DialogResult.No), Modal.Reply(DialogResult.No))
+        scenario.GetScen.PerformClick()
+        Assert.Equal({"Use this ship?", "Use this ship?"}, Modal.Messages)
+        Dim listed As New List(Of String)
+        Modal.Answer(Sub(f)
+                         Dim views = f.Controls.OfType(Of Control).SelectMany(Function(c) c.Controls.OfType(Of ListView)().Concat(If(TypeOf c Is ListView, {CType(c, ListView)}, {})))
+                         listed.AddRange(views.SelectMany(Function(v) v.Items.OfType(Of ListViewItem)().Select(Function(i) i.Text)))
+                         f.DialogResult = DialogResult.Cancel
+                     End Sub)
+        scenario.GetScen.PerformClick()
+        Assert.Contains("Sample.scn", listed)
+        scenario.Dispose()
     End Sub
 
     <Fact>
@@ -89,6 +128,8 @@ Public Class VesselTests
                       "Not a valid Log Number, use MM/DD/YYY HH:MM:SS xM or MMDDYYYYHHMMSSxM"}, Modal.Messages)
         Modal.Leave(vessel.Date_In, "01152026103000PM")
         Assert.Equal(#1/15/2026 10:30:00 PM#, CDate(vessel.Date_In.Text))
+        Modal.Leave(vessel.Date_In, "13452026103000PM")
+        Assert.Equal("", vessel.Date_In.Text)
         Modal.Leave(vessel.Date_In, "")
         Assert.True(IsDate(vessel.Date_In.Text))
         vessel.Dispose()

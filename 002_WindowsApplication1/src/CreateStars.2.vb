@@ -115,7 +115,14 @@ Partial Public Class CreateStars
         ' The path is wrapped in single quotes so a folder name with spaces stays one data source
         ' value for the Jet provider.
         con.ConnectionString = "Provider=Microsoft.jet.oledb.4.0;data source='" & path & "'"
-        con.Open()
+        ' A database the ini does not name, or names wrongly, is chosen with Open, as without
+        ' the ini.
+        Try
+            con.Open()
+        Catch ex As Exception
+            MsgBox("MultiStarOrbiter database not found: " & path)
+            Exit Sub
+        End Try
         ' Sorting in the query gives the list its order, since the ComboBox shows rows in table
         ' order.
         sql = "SELECT * FROM Star_Data ORDER BY Stellar_Type"

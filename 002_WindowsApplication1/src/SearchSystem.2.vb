@@ -42,9 +42,10 @@ Partial Public Class SearchSystem
             If linein = "[MultiStarOrbiter Root Directory]" Then
                 path = reader.ReadLine()
                 len_path = Len(path)
-                ' The last 20 characters of the database path are kept for TestPath; a TestPath
-                ' result of 2 stops every search before the connection is built.
-                pathtest = Mid(path, len_path - 19, 20)
+                ' The last 20 characters of the database path, or all of a shorter one, are kept
+                ' for TestPath; a TestPath result of 2 stops every search before the connection is
+                ' built.
+                pathtest = Mid(path, Math.Max(len_path - 19, 1), 20)
                 Me.DataBasePath.Text = path
                 gothcount = gothcount + 1
             End If
@@ -53,6 +54,7 @@ Partial Public Class SearchSystem
                 Exit Do
             End If
         Loop
+        reader.Close()
 
         ' If orbiter.exe is not in the configured root, the startup folder is used as the root
         ' instead.
@@ -107,7 +109,7 @@ Partial Public Class SearchSystem
             If linein = "[MultiStarOrbiter Root Directory]" Then
                 path = reader.ReadLine()
                 len_path = Len(path)
-                pathtest = Mid(path, len_path - 19, 20)
+                pathtest = Mid(path, Math.Max(len_path - 19, 1), 20)
                 Me.DataBasePath.Text = path
                 gothcount = gothcount + 1
             End If
@@ -116,6 +118,7 @@ Partial Public Class SearchSystem
                 Exit Do
             End If
         Loop
+        reader.Close()
 
         If Not System.IO.File.Exists(OrbiterRootPath + "\orbiter.exe") Then
             MsgBox("Orbiter Directory not found: " + OrbiterRootPath)

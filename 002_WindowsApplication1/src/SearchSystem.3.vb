@@ -838,6 +838,7 @@ Partial Public Class SearchSystem
     Private Sub ClearStars()
 
         Star_CoordTextBox.Text = ""
+        System_NameTextBox.Text = ""
         Star_NameTextBox.Text = ""
         Stellar_TypeTextBox.Text = ""
         Star_TypeTextBox.Text = ""

@@ -321,6 +321,7 @@ Partial Public Class SearchSystem
         Me.Hide()
         newForm.ShowDialog()
         Me.Show()
+        newForm.Dispose()
 
     End Sub
 

@@ -88,6 +88,7 @@ Public Class SystemTextures
                 Exit While
             End If
         End While
+        SettingsFile.Close()
         ' The database is opened only when orbiter.exe is found in the root folder. Otherwise the
         ' operation panels stay hidden.
         If System.IO.File.Exists(OrbiterRootPath & "\orbiter.exe") = False Then
@@ -155,6 +156,7 @@ Public Class SystemTextures
                 Exit While
             End If
         End While
+        SettingsFile.Close()
         ' The database opens only when orbiter.exe exists under the root read from the ini.
         If System.IO.File.Exists(OrbiterRootPath & "\orbiter.exe") = False Then
             MsgBox("Orbiter Directory not found: " & OrbiterRootPath)
@@ -351,9 +353,8 @@ Public Class SystemTextures
 
     Private Sub SaveButn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButn.Click
         ' The texture is looked up as root + "\Textures\" + name + ".tex", e.g. "C:\Orbiter" and
-        ' "abc" give "C:\Orbiter\Textures\abc.tex". This check runs before the empty-name check,
-        ' so an empty name is tested as "\Textures\.tex".
-        If System.IO.File.Exists(OrbiterRootPath & OrbiterTextures & Type_In.Text.Trim & ".tex") = False Then
+        ' "abc" give "C:\Orbiter\Textures\abc.tex". An empty name is left to the check below.
+        If System.IO.File.Exists(OrbiterRootPath & OrbiterTextures & Type_In.Text.Trim & ".tex") = False And Type_In.Text <> "" Then
             MsgBox("Texture " & Type_In.Text.Trim & ".txt not found in Orbiter Textures Directory")
             Exit Sub
         End If
@@ -519,10 +520,12 @@ Public Class SystemTextures
             End Try
 
             ' The count query, not Fill, decides whether a match exists. Fill with no rows does
-            ' not throw.
+            ' not throw; with no match Cancel_It puts the panel back to its idle state.
             If PlanetCount > 0 Then
                 Nbr_In.Text = PlanetTexds.Tables("Planet_Names").Rows(0)("Planet_Nbr")
                 Type_In.Text = PlanetTexds.Tables("Planet_Names").Rows(0)("Planet_Type")
+            Else
+                Cancel_It()
             End If
             Nbr_In.ReadOnly = True
             con.Close()
@@ -557,6 +560,8 @@ Public Class SystemTextures
             If MoonCount > 0 Then
                 Nbr_In.Text = MoonTexds.Tables("Moon_Names").Rows(0)("Moon_Nbr")
                 Type_In.Text = MoonTexds.Tables("Moon_Names").Rows(0)("Moon_Type")
+            Else
+                Cancel_It()
             End If
             Nbr_In.ReadOnly = True
             con.Close()
@@ -585,7 +590,7 @@ Public Class SystemTextures
             PlanetCount = GetTexCount(con, PlanetTexcmd)
             PlanetTexsql = "SELECT * FROM Planet_Names Where (Planet_Type LIKE ?) AND (Planet_Nbr > 9)"
             myPlanetTexAdapter = New OleDbDataAdapter(PlanetTexsql, con)
-            myPlanetTexAdapter.SelectCommand.Parameters.AddWithValue("@Type", Type_In.Text & "%")
+            myPlanetTexAdapter.SelectCommand.Parameters.AddWithValue("@Type", Type_In.Text.Trim & "%")
             PlanetTexds = New DataSet
             Try
                 myPlanetTexAdapter.Fill(PlanetTexds, "Planet_Names")
@@ -620,7 +625,7 @@ Public Class SystemTextures
             MoonCount = GetTexCount(con, MoonTexcmd)
             MoonTexsql = "SELECT * FROM Moon_Names Where (Moon_Type LIKE ?) AND (Moon_Nbr > 23)"
             myMoonTexAdapter = New OleDbDataAdapter(MoonTexsql, con)
-            myMoonTexAdapter.SelectCommand.Parameters.AddWithValue("@Type", Type_In.Text & "%")
+            myMoonTexAdapter.SelectCommand.Parameters.AddWithValue("@Type", Type_In.Text.Trim & "%")
             MoonTexds = New DataSet
             Try
                 myMoonTexAdapter.Fill(MoonTexds, "Moon_Names")

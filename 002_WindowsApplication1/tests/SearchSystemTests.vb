@@ -9,6 +9,20 @@ Public Class SearchSystemTests
     End Sub
 
     <Fact>
+    Public Sub AShortDatabasePathInTheIniIsRefusedBySearchAndCreate()
+        IO.File.WriteAllLines(Work.Ini, {"[Orbiter Root Directory]", Work.Orbiter, "[MultiStarOrbiter Root Directory]", "x.mdb"})
+        Modal.Answer()
+        Dim form As New SearchSystem(Work.Folder)
+        form.Show()
+        form.TextBox1.Text = "*"
+        form.StarName.PerformClick()
+        form.Dispose()
+        Dim create As New CreateStars(Work.Folder)
+        create.Dispose()
+        Assert.Equal({"Not an MultiStarOrbiter file", "MultiStarOrbiter database not found: x.mdb"}, Modal.Messages)
+    End Sub
+
+    <Fact>
     Public Sub EditsAreSavedOnEachStepAndOnClose()
         Dim form As New SearchSystem(Work.Folder)
         form.Show()

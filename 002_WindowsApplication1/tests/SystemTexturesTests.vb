@@ -60,13 +60,17 @@ Public Class SystemTexturesTests
         form.FindNButn.PerformClick()
         Assert.Equal("", form.Type_In.Text)
         form.ModRec.PerformClick()
+        form.Nbr_In.Text = "12"
+        form.FindNButn.PerformClick()
+        Assert.True(form.AddRec.Visible And form.ModRec.Visible And Not form.SaveButn.Visible)
+        form.ModRec.PerformClick()
         form.Nbr_In.Text = "11"
         form.FindNButn.PerformClick()
         Assert.Equal("Vulture", form.Type_In.Text)
         form.CancelBtn.PerformClick()
 
         form.ModRec.PerformClick()
-        form.Type_In.Text = "vul"
+        form.Type_In.Text = "vul "
         form.FindTButn.PerformClick()
         Assert.Equal("10 Vulcan", form.Nbr_In.Text & " " & form.Type_In.Text)
         form.NextButn.PerformClick()
