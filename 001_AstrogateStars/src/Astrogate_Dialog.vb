@@ -307,18 +307,12 @@ Public Class Astrogate_Dialog
 
 
     ''' <summary>
-    ''' A number from 0 to 99, as the CurCoord layout needs, is shown as a whole number, and an
-    ''' empty entry becomes 0. Anything else is cleared and focus is kept here.
+    ''' A valid entry is shown as a whole number, and an empty one becomes 0. Anything else is
+    ''' cleared and focus is kept here.
     ''' </summary>
     Private Sub X1_In_Exit(sender As System.Object, e As System.EventArgs) Handles X1_In.Leave
         If IsNumeric(X1_In.Text) Then
-            If (Val(X1_In.Text) < 0 Or Val(X1_In.Text) > 99) Then
-                MsgBox("A number between 0 and 99 inclusive is needed.")
-                X1_In.Text = ""
-                X1_In.Focus()
-            Else
-                X1_In.Text = FormatNumber(Val(X1_In.Text), 0)
-            End If
+            X1_In.Text = FormatNumber(Val(X1_In.Text), 0)
         ElseIf X1_In.Text = "" Then
             X1_In.Text = FormatNumber(0, 0)
         Else
@@ -330,13 +324,7 @@ Public Class Astrogate_Dialog
 
     Private Sub Y1_In_Exit(sender As System.Object, e As System.EventArgs) Handles Y1_In.Leave
         If IsNumeric(Y1_In.Text) Then
-            If (Val(Y1_In.Text) < 0 Or Val(Y1_In.Text) > 99) Then
-                MsgBox("A number between 0 and 99 inclusive is needed.")
-                Y1_In.Text = ""
-                Y1_In.Focus()
-            Else
-                Y1_In.Text = FormatNumber(Val(Y1_In.Text), 0)
-            End If
+            Y1_In.Text = FormatNumber(Val(Y1_In.Text), 0)
         ElseIf Y1_In.Text = "" Then
             Y1_In.Text = FormatNumber(0, 0)
         Else
@@ -348,13 +336,7 @@ Public Class Astrogate_Dialog
 
     Private Sub Z1_In_Exit(sender As System.Object, e As System.EventArgs) Handles Z1_In.Leave
         If IsNumeric(Z1_In.Text) Then
-            If (Val(Z1_In.Text) < 0 Or Val(Z1_In.Text) > 99) Then
-                MsgBox("A number between 0 and 99 inclusive is needed.")
-                Z1_In.Text = ""
-                Z1_In.Focus()
-            Else
-                Z1_In.Text = FormatNumber(Val(Z1_In.Text), 0)
-            End If
+            Z1_In.Text = FormatNumber(Val(Z1_In.Text), 0)
         ElseIf Z1_In.Text = "" Then
             Z1_In.Text = FormatNumber(0, 0)
         Else

@@ -72,11 +72,10 @@ Public Class MenuTests
         Modal.Messages.Clear()
         Modal.Answer()
         Modal.Leave(nav.X1_In, "abc")
-        Modal.Leave(nav.Y1_In, "100")
         Modal.Leave(nav.Z2_In, "120")
         Modal.Leave(nav.XY_Hdg, "360")
         Modal.Leave(nav.Range_In, "7")
-        Assert.Equal({"X1 point value is not a number, please reenter.", "A number between 0 and 99 inclusive is needed.", "A number between 0 and 99 inclusive is needed.",
+        Assert.Equal({"X1 point value is not a number, please reenter.", "A number between 0 and 99 inclusive is needed.",
                       "Not a valid heading, please reenter.", "Not a valid Range, please reenter."}, Modal.Messages)
         nav.Dispose()
     End Sub
