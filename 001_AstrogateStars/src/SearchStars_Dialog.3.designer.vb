@@ -1,4 +1,0 @@
-Partial Class SearchStars_Dialog
-    Inherits System.Windows.Forms.Form
-
-End Class
