@@ -108,7 +108,7 @@ Partial Public Class SearchStars_Dialog
     ''' Handles StarCoord.Click. It searches the Stars table within the range around the entered
     ''' coordinate and shows the first accepted system with its first planet and moon.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarCoord.Click
+    Private Sub StarCoord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarCoord.Click
 
         'Used to find Range of numbers submitted by user
 

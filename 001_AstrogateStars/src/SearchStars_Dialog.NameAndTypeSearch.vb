@@ -10,7 +10,7 @@ Partial Public Class SearchStars_Dialog
     ''' Searches by Star_Name within the coordinate windows, showing the first qualifying star with
     ''' its first planet and first moon.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles StarName.Click
+    Private Sub StarName_Click(sender As Object, e As EventArgs) Handles StarName.Click
 
         ' A result of 2 from TestPath stops the search before any connection is opened.
         If TestPath(path, pathtest) = 2 Then Exit Sub
@@ -186,7 +186,7 @@ Partial Public Class SearchStars_Dialog
     ''' <summary>
     ''' Same steps as the star name search, but filters on Stellar_Type.
     ''' </summary>
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles StellarType.Click
+    Private Sub StellarType_Click(sender As Object, e As EventArgs) Handles StellarType.Click
         If TestPath(path, pathtest) = 2 Then Exit Sub
 
         Dim Searchsql As String
@@ -324,7 +324,7 @@ Partial Public Class SearchStars_Dialog
     ''' <summary>
     ''' Same steps as the other searches, but filters on Star_Type.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles StarType.Click
+    Private Sub StarType_Click(sender As Object, e As EventArgs) Handles StarType.Click
         Dim Searchsql As String
         Dim i As Double
 

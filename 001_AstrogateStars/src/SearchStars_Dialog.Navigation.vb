@@ -10,7 +10,7 @@ Imports System.Data.SqlClient
 Partial Public Class SearchStars_Dialog
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextStar.Click
+    Private Sub NextStar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextStar.Click
 
 
         ' TestPath returns 2 when no file is chosen or its name is not MultiStarOrbiter.mdb.
@@ -148,7 +148,7 @@ Partial Public Class SearchStars_Dialog
         End If
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevStar.Click
+    Private Sub PrevStar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevStar.Click
 
         If TestPath(path, pathtest) = 2 Then
             Return
@@ -265,7 +265,7 @@ Partial Public Class SearchStars_Dialog
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextPlan.Click
+    Private Sub NextPlan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextPlan.Click
 
         If TestPath(path, pathtest) = 2 Then
             Return
@@ -326,7 +326,7 @@ Partial Public Class SearchStars_Dialog
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevPlan.Click
+    Private Sub PrevPlan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevPlan.Click
 
         If TestPath(path, pathtest) = 2 Then
             Return
@@ -385,7 +385,7 @@ Partial Public Class SearchStars_Dialog
 
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextMoon.Click
+    Private Sub NextMoon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextMoon.Click
 
         If TestPath(path, pathtest) = 2 Then
             Return
@@ -420,7 +420,7 @@ Partial Public Class SearchStars_Dialog
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevMoon.Click
+    Private Sub PrevMoon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevMoon.Click
 
         If TestPath(path, pathtest) = 2 Then
             Return

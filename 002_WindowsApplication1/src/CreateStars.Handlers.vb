@@ -144,7 +144,7 @@ Partial Public Class CreateStars
     ''' This runs after the constructor, which has already set CurDir. It reads the ini file again
     ''' and resets path to the ini value, but it does not query the database.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CreateStars_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Dim fs As System.IO.StreamReader

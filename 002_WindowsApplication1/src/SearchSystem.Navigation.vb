@@ -8,7 +8,7 @@ Partial Public Class SearchSystem
     ''' planet and moon. The connection, Starsql and StarCount set here are reused by all the Next
     ''' and Prev handlers.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarType.Click
+    Private Sub StarType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarType.Click
 
         ' *********************************************************************
         ' Find Stars of the given type and display the first Star
@@ -128,7 +128,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextStar.Click
+    Private Sub NextStar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextStar.Click
 
         ' *********************************************************************
         ' Save Data and Move to next Star
@@ -249,7 +249,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevStar.Click
+    Private Sub PrevStar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevStar.Click
 
         ' *********************************************************************
         ' Save Data and Move to previous Star
@@ -366,7 +366,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextPlan.Click
+    Private Sub NextPlan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextPlan.Click
 
         ' *********************************************************************
         ' Save Data and Move to next planet
@@ -454,7 +454,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevPlan.Click
+    Private Sub PrevPlan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevPlan.Click
 
         ' *********************************************************************
         ' Save Data and Move to previous Planet
@@ -539,7 +539,7 @@ Partial Public Class SearchSystem
     ''' <summary>
     ''' Saves only the moon row; star and planet rows are written when those levels move.
     ''' </summary>
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextMoon.Click
+    Private Sub NextMoon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextMoon.Click
         ' *********************************************************************
         ' Save Data and Move to next Moon
         ' *********************************************************************
@@ -594,7 +594,7 @@ Partial Public Class SearchSystem
     ''' <summary>
     ''' Mirrors the next-moon handler; the save again comes before the index change.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevMoon.Click
+    Private Sub PrevMoon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrevMoon.Click
         ' *********************************************************************
         ' Save Data and Move to previous Moon
         ' *********************************************************************

@@ -284,7 +284,7 @@ Partial Public Class SearchSystem
     ''' Saves star, then planet, then moon, and only after that closes the connection. The saves go
     ''' through adapters on con, so closing first would leave them without their connection.
     ''' </summary>
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseMe.Click
+    Private Sub CloseMe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseMe.Click
 
         ' An empty star coordinate means no star record is loaded, so there is nothing to save.
         If Star_CoordTextBox.Text <> "" Then

@@ -80,7 +80,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub SearchStars_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub SearchSystem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Dim reader As StreamReader
         Dim linein As String
@@ -145,7 +145,7 @@ Partial Public Class SearchSystem
     Private pathtest As String = ""
     Private con As New OleDb.OleDbConnection
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarCoord.Click
+    Private Sub StarCoord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarCoord.Click
         Dim srchcorstr As String
         Dim lowstar_x As Integer
         Dim uppstar_x As Integer
@@ -267,7 +267,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarName.Click
+    Private Sub StarName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StarName.Click
 
         If TestPath(path, pathtest) = 2 Then
             Exit Sub
@@ -331,7 +331,7 @@ Partial Public Class SearchSystem
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StellarType.Click
+    Private Sub StellarType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StellarType.Click
 
         If TestPath(path, pathtest) = 2 Then
             Exit Sub
