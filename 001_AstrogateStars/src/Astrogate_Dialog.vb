@@ -57,7 +57,6 @@ Public Class Astrogate_Dialog
         End If
         Dim RadAzBase As Double
         Dim RadElevBase As Double
-        Dim RadZBase As Double
         Dim xBase As Double
         Dim yBase As Double
         Dim zBase As Double

@@ -518,7 +518,7 @@ Public Class PrintConf
     ''' Converts degrees to radians: 180 gives Math.PI.
     ''' </summary>
     Private Shared Function ConvertDegrees(ByVal Degrees As Double) As Double
-        ConvertDegrees = CType(Degrees * (Math.PI / 180), Double)  ' to radians
+        ConvertDegrees = Degrees * (Math.PI / 180)  ' to radians
     End Function
 
 

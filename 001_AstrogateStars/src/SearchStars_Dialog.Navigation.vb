@@ -569,8 +569,7 @@ Partial Public Class SearchStars_Dialog
         Try
             STLoc = CStr(Stards.Tables("Stars").Rows(rownumber).Item("Star_Coord"))
         Catch ex As Exception
-            Dim Distance As Double = 0
-            Return Distance
+            Return 0
         End Try
 
         X1_Test = Val(Mid(CurLoc, 1, 2))
@@ -584,8 +583,7 @@ Partial Public Class SearchStars_Dialog
         ' Coordinates are six-character strings read as three two-digit fields X, Y and Z. For
         ' "010203" and "040607" the differences are 3, 4 and 4, so the distance is Sqrt(9 + 16 +
         ' 16), about 6.403. Val turns a non-numeric field into 0.
-        Dim SDist As Double = Sqrt(((X2_Test - X1_Test) ^ 2) + ((Y2_Test - Y1_Test) ^ 2) + ((Z2_Test - Z1_Test) ^ 2))
-        Return SDist
+        Return Sqrt(((X2_Test - X1_Test) ^ 2) + ((Y2_Test - Y1_Test) ^ 2) + ((Z2_Test - Z1_Test) ^ 2))
 
     End Function
 

@@ -429,9 +429,7 @@ Public Class SetVessel
     End Sub
 
     Private Function GetDistance(ByVal pos As Vector3) As Double
-        Dim d As Double
-        d = Sqrt(pos.x ^ 2 + pos.y ^ 2 + pos.z ^ 2)
-        Return d
+        Return Sqrt(pos.x ^ 2 + pos.y ^ 2 + pos.z ^ 2)
     End Function
 
 

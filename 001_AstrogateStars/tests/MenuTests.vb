@@ -1,4 +1,4 @@
-' Jobs of MultiStarMenu: start, astrogate, remember location.
+' Tests of MultiStarMenu: start, astrogate, remember location.
 Public Class MenuTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' Jobs of SearchStars_Dialog: search star systems, choose a destination; and of PrintConf.
+' Tests of SearchStars_Dialog: search star systems, choose a destination; and of PrintConf.
 Public Class SearchTests
     Private ReadOnly Work As New Workspace("505050", "505050")
 

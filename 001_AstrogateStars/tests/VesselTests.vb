@@ -1,4 +1,4 @@
-' Job of SetVessel (menu: Vessel Conf): places a vessel around a chosen body in a scenario.
+' Tests of SetVessel (menu: Vessel Conf): places a vessel around a chosen body in a scenario.
 Public Class VesselTests
 
     Private Shared Function Vector(ByVal text As String) As Double()

@@ -1,4 +1,4 @@
-' Job of CreateStars: puts new star systems into the database.
+' Tests of CreateStars: puts new star systems into the database.
 Public Class CreateStarsTests
     Private ReadOnly Work As New Workspace()
 

@@ -1,4 +1,4 @@
-' Job of StarSystemMenu, the start of 002: one button per form.
+' Tests of StarSystemMenu, the start of 002: one button per form.
 Public Class MenuTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' Job of SearchSystem: search, page and edit star systems, saving each step.
+' Tests of SearchSystem: search, page and edit star systems, saving each step.
 Public Class SearchSystemTests
     Private ReadOnly Work As New Workspace()
 

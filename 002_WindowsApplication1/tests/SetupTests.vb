@@ -1,4 +1,4 @@
-' Job of Setup: picks the database and the simulator's folder, writes MultiStarOrbiter.ini.
+' Tests of Setup: picks the database and the simulator's folder, writes MultiStarOrbiter.ini.
 Public Class SetupTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' Job of SystemTextures: lists, adds and changes texture names.
+' Tests of SystemTextures: lists, adds and changes texture names.
 Public Class SystemTexturesTests
     Private ReadOnly Work As New Workspace()
 
